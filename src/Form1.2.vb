@@ -1,0 +1,28 @@
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Dim jazyk As String = "cz"
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    Private Sub Form1_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        vyslU.Text = Nothing
+        vyslD.Text = Nothing
+        ' Case-sensitive match on the region part, so "cs-CZ" gives Czech, while a neutral "cs" or
+        ' any other culture falls back to English.
+        If Not System.Threading.Thread.CurrentThread.CurrentCulture.Name.Contains("CZ") Then
+            jazyk = "en"
+        End If
+        Select Case jazyk
+            Case "cz"
+                ' Applies the language by raising the menu item's Click handler.
+                Cesky.PerformClick()
+
+            Case "en"
+                English.PerformClick()
+        End Select
+        Me.BackColor = Color.FromArgb(212, 208, 200)
+    End Sub
+End Class
