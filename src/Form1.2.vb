@@ -15,6 +15,9 @@ Partial Public Class Form1
         If Not System.Threading.Thread.CurrentThread.CurrentCulture.Name.Contains("CZ") Then
             jazyk = "en"
         End If
+        ' The inputs take a decimal comma in either language, so numbers are read and shown in a
+        ' culture that uses it.
+        System.Threading.Thread.CurrentThread.CurrentCulture = New System.Globalization.CultureInfo("cs-CZ")
         Select Case jazyk
             Case "cz"
                 ' Applies the language by raising the menu item's Click handler.

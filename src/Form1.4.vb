@@ -12,8 +12,8 @@ Partial Public Class Form1
         Dim pom As Double()
         'vypocet a(u)
         Dim au As Double
-        ' CSng parses using the current culture, so the comma allowed by the key filter is read as
-        ' a decimal point only under a culture that uses it. Example: C4=10, C9=2, C6=3, C10=1
+        ' CSng parses using the current culture, which Form1_Load sets to one that reads the comma
+        ' allowed by the key filter as a decimal point. Example: C4=10, C9=2, C6=3, C10=1
         ' gives au = 1 - 8/4 = -1.
         au = 1 - (CSng(C4u.Text) - CSng(C9u.Text)) / (CSng(C6u.Text) + CSng(C10u.Text))
         C14u.Text = Format((au), "0.00")
@@ -45,23 +45,23 @@ Partial Public Class Form1
         Dim ep As Double = 0
         ' When aa equals 1, the divisor is 0 and ep becomes infinite.
         ep = CSng(C7u.Text) / (1 - aa) + CSng(C8u.Text) / 2
-        C19u.Text = Format((ep), "0.000")
+        C21u.Text = Format((ep), "0.000")
 
         'xo
         Dim xo As Double = 0
         xo = ep - CSng(C8u.Text)
-        C20u.Text = Format((xo), "0.000")
+        C22u.Text = Format((xo), "0.000")
 
         'vypocet em
         Dim em As Double = 0
         em = CSng(C7u.Text) / (1 - au) + Cu / 2
-        C21u.Text = Format((em), "0.000")
+        C19u.Text = Format((em), "0.000")
 
         'xu
         Dim xu As Double = 0
         ' Because xu = em - Cu, the term em - xu in ex below equals Cu.
         xu = em - Cu
-        C22u.Text = Format((xu), "0.000")
+        C20u.Text = Format((xu), "0.000")
 
         'vypocet mmax
         Dim mmax As Double = 0
@@ -296,11 +296,13 @@ Partial Public Class Form1
     Private Sub Cesky_Click(sender As Object, e As EventArgs) Handles Cesky.Click
         set_lang("cz")
         English.Checked = False
+        Cesky.Checked = True
     End Sub
 
     Private Sub English_Click(sender As Object, e As EventArgs) Handles English.Click
         set_lang("en")
         Cesky.Checked = False
+        English.Checked = True
     End Sub
 
     Private Sub textbox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) _

@@ -58,8 +58,9 @@ Public Class Form1Tests
         End Using
         Using form = Open("en-US")
             Assert.Equal("Up / Down converter choke design", form.Text)
-            Expect(form, "TabPage1=Up", "TabPage2=Down")
-            Assert.StartsWith(EnglishLine, Find(form, "vyslD").Text)
+            ' The defaults' decimal commas read the same as under cs-CZ.
+            Expect(form, "TabPage1=Up", "TabPage2=Down", "C16u=334,9", "C16d=69,7",
+                   "vyslU=" & EnglishLine & "3-4", "vyslD=" & EnglishLine & ">=4")
         End Using
     End Sub
 
@@ -67,8 +68,8 @@ Public Class Form1Tests
     Public Sub UpTabDesignsTheChokeFromNewInputs()
         Using form = Open("cs-CZ")
             Enter(form, UpInputs)
-            Expect(form, "C14u=0,75", "C15u=0,50", "C16u=500,0", "C17u=375,0", "C18u=1,500", "C19u=3,000",
-                   "C20u=1,000", "C21u=4,750", "C22u=3,250", "C23u=5641", "C24u=4,023", "H22u=2000",
+            Expect(form, "C14u=0,75", "C15u=0,50", "C16u=500,0", "C17u=375,0", "C18u=1,500", "C19u=4,750",
+                   "C20u=3,250", "C21u=3,000", "C22u=1,000", "C23u=5641", "C24u=4,023", "H22u=2000",
                    "H23u=9500", "H24u=251", "H25u=1194", "H26u=942", "L22u=8,09", "vyslU=" & CzechLine & ">4")
         End Using
     End Sub
@@ -115,6 +116,8 @@ Public Class Form1Tests
             Assert.StartsWith(CzechLine, Find(form, "vyslD").Text)
             Assert.True(CType(menu("Cesky"), ToolStripMenuItem).Checked)
             Assert.False(CType(menu("English"), ToolStripMenuItem).Checked)
+            menu("Cesky").PerformClick()
+            Assert.True(CType(menu("Cesky"), ToolStripMenuItem).Checked)
         End Using
     End Sub
 
