@@ -1,6 +1,4 @@
-Imports System.Drawing.Printing
 Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Applies the chosen language ("cz" or "en") to captions, tooltips and the two stored strings,

@@ -1,5 +1,4 @@
 Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
 
     Private Sub vypocetUP()
         ' Each failing statement is skipped and execution continues. An empty or unparsable field
