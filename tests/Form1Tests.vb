@@ -13,13 +13,13 @@ Public Class Form1Tests
     Private Const CzechLine As String = "Doporučená velikost tlumivky řady GARSAZO : "
     Private Const EnglishLine As String = "Recommended GARSAZO choke series size : "
 
-    ' Worked by hand from vypocetUP: au = 0.75, aa = 0.5, sigmau = 500, Cu = 1.5, em = 4.75, so
-    ' mmax = 0.5 * 500 * 4.75^2 = 5640.625 at 10 kHz.
+    ' Worked by hand from vypocetUP: dmax = 0.75, dmin = 0.5, Lmax = 500, DIvystmin = 1.5,
+    ' ILmaxUvstmin = 4.75, so WL = 0.5 * 500 * 4.75^2 = 5640.625 at 10 kHz.
     Private Shared ReadOnly UpInputs As String() = {"C3u=16", "C4u=11", "C5u=21", "C6u=39", "C7u=1", "C8u=2",
         "C9u=1", "C10u=1", "C11u=10", "H14u=100", "H15u=100", "H16u=50", "H17u=0,5"}
 
-    ' Worked by hand from vypocetDOWN: ad = 0.5, aa = 0.25, sigmad = 375, Cd = 2/3, ema = 2.5, so
-    ' mmax = 0.5 * 375 * 2.5^2 = 1171.875 at 10 kHz.
+    ' Worked by hand from vypocetDOWN: dmax = 0.5, dmin = 0.25, Lmax = 375, DIvystmin = 2/3,
+    ' ILmaxUvstmax = 2.5, so WL = 0.5 * 375 * 2.5^2 = 1171.875 at 10 kHz.
     Private Shared ReadOnly DownInputs As String() = {"C3d=16", "C4d=11", "C5d=21", "C6d=4", "C7d=2", "C8d=1",
         "C9d=1", "C10d=1", "C11d=10", "H14d=100", "H15d=100", "H16d=50", "H17d=0,5"}
 
@@ -134,7 +134,7 @@ Public Class Form1Tests
         Assert.True(form.IsDisposed)
     End Sub
 
-    ' On both tabs the ripple term cancels the frequency, so mmax falls as 1/f and the frequency
+    ' On both tabs the ripple term cancels the frequency, so WL falls as 1/f and the frequency
     ' alone walks the energy to just below and just above each threshold.
     <Fact>
     Public Sub RecommendedSizeFollowsEachEnergyThresholdOnBothTabs()
